@@ -1,0 +1,37 @@
+Public Class FrmCalc
+
+    Private Sub UltraButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UltraButton1.Click
+
+        Try
+
+            Dim numRU As String = ""
+
+            ' Reset first, so a failed calculation leaves 0 showing rather than the previous
+            ' result.
+            NumUp2.Value = 0
+            ' The second argument, 2, is the number of decimal places kept.
+            numRU = "roundup(" & NumUp1.Value & ",2)"
+            NumUp2.Value = UltraCalcManager1.Calculate(numRU)
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+
+    End Sub
+
+    Private Sub UltraButton2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UltraButton2.Click
+
+        Try
+
+            Dim numRU As String = ""
+
+            numDown2.Value = 0
+            numRU = "rounddown(" & numDown1.Value & ",2)"
+            numDown2.Value = UltraCalcManager1.Calculate(numRU)
+
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+
+
+    End Sub
+End Class
