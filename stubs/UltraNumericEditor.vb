@@ -1,6 +1,5 @@
 ' Stand-in for the outside control suite's numeric editor, which no registry serves:
 ' a text box whose Value is its text read as a number that fits MaskInput.
-
 Namespace Infragistics.Win.UltraWinEditors
 
     Public Enum NumericType
