@@ -10,7 +10,7 @@ Public Class FrmCalc
             ' result.
             NumUp2.Value = 0
             ' The second argument, 2, is the number of decimal places kept.
-            numRU = "roundup(" & NumUp1.Value & ",2)"
+            numRU = "roundup(" & Convert.ToString(NumUp1.Value, Globalization.CultureInfo.InvariantCulture) & ",2)"
             NumUp2.Value = UltraCalcManager1.Calculate(numRU)
         Catch ex As Exception
             MsgBox(ex.Message)
@@ -25,7 +25,7 @@ Public Class FrmCalc
             Dim numRU As String = ""
 
             numDown2.Value = 0
-            numRU = "rounddown(" & numDown1.Value & ",2)"
+            numRU = "rounddown(" & Convert.ToString(numDown1.Value, Globalization.CultureInfo.InvariantCulture) & ",2)"
             numDown2.Value = UltraCalcManager1.Calculate(numRU)
 
         Catch ex As Exception
