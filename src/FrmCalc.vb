@@ -4,14 +4,14 @@ Public Class FrmCalc
 
         Try
 
-            Dim numRU As String = ""
+            Dim formula As String = ""
 
             ' Reset first, so a failed calculation leaves 0 showing rather than the previous
             ' result.
             NumUp2.Value = 0
             ' The second argument, 2, is the number of decimal places kept.
-            numRU = "roundup(" & Convert.ToString(NumUp1.Value, Globalization.CultureInfo.InvariantCulture) & ",2)"
-            NumUp2.Value = UltraCalcManager1.Calculate(numRU)
+            formula = "roundup(" & Convert.ToString(NumUp1.Value, Globalization.CultureInfo.InvariantCulture) & ",2)"
+            NumUp2.Value = UltraCalcManager1.Calculate(formula)
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
@@ -22,11 +22,11 @@ Public Class FrmCalc
 
         Try
 
-            Dim numRU As String = ""
+            Dim formula As String = ""
 
             numDown2.Value = 0
-            numRU = "rounddown(" & Convert.ToString(numDown1.Value, Globalization.CultureInfo.InvariantCulture) & ",2)"
-            numDown2.Value = UltraCalcManager1.Calculate(numRU)
+            formula = "rounddown(" & Convert.ToString(numDown1.Value, Globalization.CultureInfo.InvariantCulture) & ",2)"
+            numDown2.Value = UltraCalcManager1.Calculate(formula)
 
         Catch ex As Exception
             MsgBox(ex.Message)
